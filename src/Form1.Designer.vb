@@ -22,6 +22,7 @@ Partial Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.mainMenu1 = New System.Windows.Forms.MainMenu
         Me.MenuItem1 = New System.Windows.Forms.MenuItem
+        Me.MenuItem2 = New System.Windows.Forms.MenuItem
         Me.PictureBoxReboot = New System.Windows.Forms.PictureBox
         Me.PictureBoxOff = New System.Windows.Forms.PictureBox
         Me.PictureBoxSb = New System.Windows.Forms.PictureBox
@@ -70,10 +71,15 @@ Partial Class Form1
         'mainMenu1
         '
         Me.mainMenu1.MenuItems.Add(Me.MenuItem1)
+        Me.mainMenu1.MenuItems.Add(Me.MenuItem2)
         '
         'MenuItem1
         '
         Me.MenuItem1.Text = "Help"
+        '
+        'MenuItem2
+        '
+        Me.MenuItem2.Text = "Exit"
         '
         'PictureBoxReboot
         '
@@ -459,6 +465,7 @@ Partial Class Form1
     Friend WithEvents PictureBoxSb As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBoxBattery As System.Windows.Forms.PictureBox
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
+    Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label

@@ -130,7 +130,7 @@ Public Class Form1
         Panel1.Location = New System.Drawing.Point(198, 253)
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         Application.Exit()
     End Sub
 

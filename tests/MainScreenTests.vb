@@ -128,9 +128,9 @@ Public Class MainScreenTests
     End Sub
 
     <Theory>
-    <InlineData("RadioButtonwarm", "BatteryTemperature=420", "Your battery is getting warm !", "PlaySound(\windows\alarm1, 0x8)")>
-    <InlineData("RadioButtonwarm", "BatteryTemperature=450", "Your battery is getting hot !!", "PlaySound(\windows\alarm1, 0x8)")>
-    <InlineData("RadioButtonhot", "BatteryTemperature=450", "Your battery is getting hot !!", "PlaySound(\windows\alarm2, 0x8)")>
+    <InlineData("RadioButtonwarm", "BatteryTemperature=420", "Your battery is getting warm !", "PlaySound(\windows\alarm1, 0x9)")>
+    <InlineData("RadioButtonwarm", "BatteryTemperature=450", "Your battery is getting hot !!", "PlaySound(\windows\alarm1, 0x9)")>
+    <InlineData("RadioButtonhot", "BatteryTemperature=450", "Your battery is getting hot !!", "PlaySound(\windows\alarm2, 0x9)")>
     <InlineData("RadioButtonhot", "BatteryTemperature=449", Nothing, Nothing)>
     Public Sub Heat_alarm_sounds_at_its_threshold_until_OK(ByVal setting As String, ByVal battery As String, ByVal warning As String, ByVal sound As String)
         Dim log As String = Device(battery)

@@ -73,22 +73,18 @@ static uint32_t dword(unsigned long long value)
 
 void GlobalMemoryStatus(MEMORYSTATUS *status)
 {
-    unsigned long long total = 0, avail = 0, swap_total = 0, swap_free = 0, kb;
+    unsigned long long total = 0, avail = 0, kb;
     char key[64];
     FILE *in = fopen("/proc/meminfo", "r");
     while (in && fscanf(in, "%63[^:]: %llu kB\n", key, &kb) == 2) {
         if (!strcmp(key, "MemTotal")) total = kb * 1024;
         if (!strcmp(key, "MemAvailable")) avail = kb * 1024;
-        if (!strcmp(key, "SwapTotal")) swap_total = kb * 1024;
-        if (!strcmp(key, "SwapFree")) swap_free = kb * 1024;
     }
     if (in)
         fclose(in);
     status->dwMemoryLoad = total ? (uint32_t)((total - avail) * 100 / total) : 0;
     status->dwTotalPhys = dword(total);
     status->dwAvailPhys = dword(avail);
-    status->dwTotalPageFile = dword(swap_total);
-    status->dwAvailPageFile = dword(swap_free);
 }
 
 uint32_t GetSystemPowerStatusEx2(SYSTEM_POWER_STATUS_EX2 *status, uint32_t length, int32_t update)

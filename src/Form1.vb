@@ -207,7 +207,7 @@ Public Class Form1
                     Labelwarning.Text = "Your battery is getting hot !!"
                 End If
 
-                Dim success As Boolean = PlaySound("\windows\alarm1", Nothing, 9)
+                PlaySound("\windows\alarm1", Nothing, 9)
                 ' The timer stops after one alarm so it does not sound on every tick. Button4
                 ' restarts it.
                 Timerheat.Enabled = False
@@ -222,7 +222,7 @@ Public Class Form1
                 Panel7.Visible = True
                 Panel7.BringToFront()
                 Labelwarning.Text = "Your battery is getting hot !!"
-                Dim success As Boolean = PlaySound("\windows\alarm2", Nothing, 9)
+                PlaySound("\windows\alarm2", Nothing, 9)
                 Timerheat.Enabled = False
 
             End If

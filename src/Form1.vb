@@ -96,7 +96,7 @@ Public Class Form1
                         End If
                         labelbatt2.Text = "Est time left : " & batt_hrsleft.ToString & " h " & batt_minsleft.ToString & " m"
                         ' The largest UInt32 value means the lifetime is unknown.
-                        If batt_lifetime = 4294967295 Then
+                        If batt_lifetime = UInteger.MaxValue Then
                             labelbatt2.Text = "Est time left : Unknown"
                         End If
 

@@ -245,7 +245,7 @@ Public Class Form1
 
     Private Sub PictureBoxshortcuts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBoxshortcuts.Click
 
-        ' This form only comes back when the heat alarm fires.
+        ' This form comes back with the shortcuts screen's Back, or when the heat alarm fires.
         Me.Hide()
         shortcuts.Show()
 
